@@ -1,0 +1,4 @@
+Partial Class frmPointnameSetting
+    Inherits System.Windows.Forms.Form
+
+End Class
