@@ -8,7 +8,7 @@ Imports Excel = Microsoft.Office.Interop.Excel
 Partial Module Module1
     Private count As Byte
     Public Row As Byte = 0, Column As Byte = 0
-    Private Const StartX1 As Integer = 20, StartY1 As Integer = 20, Pitch As Integer = 50
+    Friend Const StartX1 As Integer = 20, StartY1 As Integer = 20, Pitch As Integer = 50
     Public connection As SqlConnection
     Public command As SqlCommand
     Public dataSt As DataSet

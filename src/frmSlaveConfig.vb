@@ -4,6 +4,8 @@ Partial Public Class frmSlaveConfig
 
     Dim hasRows As Boolean
     Dim Row, Column As Byte
+    Public SumPoint As Integer
+    Dim IX, IY, Xx, Yy As Integer
 
     Friend WithEvents Chkaddr1 As System.Windows.Forms.CheckBox
     Friend WithEvents Chkaddr10 As System.Windows.Forms.CheckBox
