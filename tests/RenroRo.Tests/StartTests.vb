@@ -17,11 +17,7 @@ Public Class StartTests
         Start(folder,
             Sub(forms)
                 Dim main As frmMain = forms.frmMain
-                For k As Integer = 1 To 100
-                    Dim panel As Control = main.GroupBox1.Controls(k - 1)
-                    Assert.Equal(k <= 7, panel.Visible)
-                    If k <= 7 Then Assert.Equal(New Point(20 + 50 * ((k - 1) Mod 3), 20 + 50 * ((k - 1) \ 3)), panel.Location)
-                Next
+                AssertLayout(main, 7, 2, 3)
                 Assert.Equal(2, main.No_Of_Slave)
                 Assert.Equal(New Byte() {2, 5}, main.Scan_Addr.Take(2))
                 Assert.Equal(New Byte() {3, 4}, main.No_of_Point.Take(2))
@@ -29,7 +25,6 @@ Public Class StartTests
                 Assert.Equal(7, main.sumpointmaim)
                 Assert.Equal("Boiler", main.Pointname(1))
                 Assert.Equal("Point2", main.Pointname(2))
-                Assert.Equal(New Size(20 + 50 * 3, 20 + 50 * 2), main.GroupBox1.Size)
             End Sub)
     End Sub
 
@@ -43,6 +38,16 @@ Public Class StartTests
             End Sub)
         Assert.Equal(0, Query(folder, "SELECT * FROM TablePointSetting").Rows.Count)
         Assert.Equal(100, Query(folder, "SELECT * FROM TablePointName").Columns.Count)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesTheTextBox()
+        Start(NewDatabaseFolder(),
+            Sub(forms)
+                forms.frmMain.TextBox1.Text = "reading"
+                forms.frmMain.ClrText_btn.PerformClick()
+                Assert.Equal("", forms.frmMain.TextBox1.Text)
+            End Sub)
     End Sub
 
 End Class
