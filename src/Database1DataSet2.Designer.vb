@@ -388,6 +388,18 @@ Partial Public Class Database1DataSet2
         Return type
     End Function
     
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TableAlarmRecRowChangeEventHandler(ByVal sender As Object, ByVal e As TableAlarmRecRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TablePointIDRowChangeEventHandler(ByVal sender As Object, ByVal e As TablePointIDRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TablePointNameRowChangeEventHandler(ByVal sender As Object, ByVal e As TablePointNameRowChangeEvent)
+    
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+    Public Delegate Sub TablePointSettingRowChangeEventHandler(ByVal sender As Object, ByVal e As TablePointSettingRowChangeEvent)
+    
     <Global.System.Serializable(),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class TableAlarmRecDataTable
