@@ -12,11 +12,8 @@ Namespace Global.Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Workbooks
-        Public ReadOnly Items As New List(Of Workbook)
-
         Public Function Add() As Workbook
-            Items.Add(New Workbook)
-            Return Items(Items.Count - 1)
+            Return New Workbook
         End Function
     End Class
 
@@ -25,9 +22,9 @@ Namespace Global.Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Worksheet
-        Public ReadOnly Values As New Dictionary(Of String, Object)
-        Public ReadOnly Bold As New Dictionary(Of String, Boolean)
-        Public ReadOnly Merged As New List(Of String)
+        Friend ReadOnly Values As New Dictionary(Of String, Object)
+        Friend ReadOnly Bold As New Dictionary(Of String, Boolean)
+        Friend ReadOnly Merged As New List(Of String)
 
         Public Function Range(ByVal first As String, ByVal last As String) As Range
             Return New Range(Me, first, last)
