@@ -118,7 +118,7 @@ Partial Public Class Database1DataSet2
             MyBase.Columns.Add(Me.columnP2_ID)
             Me.columnP3_ID = New Global.System.Data.DataColumn("P3_ID", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnP3_ID)
-            Me.columnP4_ID = New Global.System.Data.DataColumn("P4_ID", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnP4_ID = New Global.System.Data.DataColumn("P4_ID", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnP4_ID)
             Me.columnP5_ID = New Global.System.Data.DataColumn("P5_ID", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnP5_ID)

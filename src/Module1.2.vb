@@ -11,8 +11,11 @@ Partial Module Module1
         ' No_Of_Slave is both the count of enabled addresses and the next free index into
         ' No_of_Point and Scan_Addr, so those arrays are packed with no gaps. Example: with
         ' addresses 1, 4 and 7 enabled, Scan_Addr(0..2) holds 1, 4, 7 and No_Of_Slave ends at 3.
-        ' Zeroing it here makes a repeated call rebuild the list from index 0.
+        ' Zeroing it here makes a repeated call rebuild the list from index 0. SumPoint and point_c
+        ' are added to below, so they are zeroed for the same reason.
         frmMain.No_Of_Slave = 0
+        frmSlaveConfig.SumPoint = 0
+        point_c = 0
 
         ' Grid cursor for the panel layout. point_Column is the column the next visible panel goes
         ' into and point_Row is its row. Both start at the top-left cell on every call.
@@ -230,10 +233,8 @@ Partial Module Module1
             ' going to the even neighbour. It throws OverflowException outside 0..255, so one
             ' address can contribute at most 255 points.
             frmMain.No_of_Point(frmMain.No_Of_Slave) = Convert.ToByte(frmSlaveConfig.NumericUpDown1.Value)
-            ' SumPoint is only added to here and never zeroed, so the total includes whatever it
-            ' held on entry. Example: with SumPoint = 0 on entry, address 1 with 8 points and
-            ' address 3 with 16 points give No_of_Point(0) = 8, No_of_Point(1) = 16 and SumPoint =
-            ' 24.
+            ' SumPoint starts at zero on every call. Example: address 1 with 8 points and address
+            ' 3 with 16 points give No_of_Point(0) = 8, No_of_Point(1) = 16 and SumPoint = 24.
             frmSlaveConfig.SumPoint += frmMain.No_of_Point(frmMain.No_Of_Slave)
             ' Scan_Addr keeps the real address number 1..20, not the index, because indexes shift
             ' whenever a lower address is disabled.
@@ -431,11 +432,10 @@ Partial Module Module1
         Column = Convert.ToByte(frmSlaveConfig.NumericUpDownColum.Value)
 
         ' Panels are visited in fixed order from 1 to 100, and each one takes the next grid cell
-        ' if fewer than SumPoint panels have been placed so far. point_c is not reset in this
-        ' method. Counting from point_c = 0 on entry, exactly the first min(SumPoint, 100) panels
-        ' are shown and every later one is hidden, because point_c grows only when a panel is
-        ' placed. Since placed panels have no gaps, a shown panel N sits at column (N - 1) Mod
-        ' Column and row (N - 1) \ Column.
+        ' if fewer than SumPoint panels have been placed so far. point_c is zeroed at the top of
+        ' this method, so exactly the first min(SumPoint, 100) panels are shown and every later
+        ' one is hidden, because point_c grows only when a panel is placed. Since placed panels
+        ' have no gaps, a shown panel N sits at column (N - 1) Mod Column and row (N - 1) \ Column.
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel1.Visible = True
             frmMain.Panel1.Enabled = True
@@ -2095,6 +2095,7 @@ Partial Module Module1
         ' Names are resolved after the reader closes and from the text boxes. An empty table
         ' therefore still yields default names for every box that is empty.
         reader.Close()
+        connection.Close()
         '1
         If frmPointnameSetting.TextBox1.Text = "" Then
             ' An empty text box yields the default name "Point1". Only the exact empty string

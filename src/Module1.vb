@@ -61,7 +61,7 @@ Partial Module Module1
             ' Headers fill row 3 from column A, and data starts at row 4.
             workSheet.Cells(3, i + 1) = headerText(i)
         Next
-        workSheet.Range("A2", "Z2").Font.Bold = True
+        workSheet.Range("A3", "Z3").Font.Bold = True
         Dim tm As New TimeSpan
         Dim dat As New DateTime
         For rows = 0 To sql.Rows.Count - 1

@@ -269,6 +269,7 @@ Partial Public Class frmPointnameSetting
 
         Loop
         reader.Close()
+        connection.Close()
     End Sub
 
 

@@ -787,14 +787,18 @@ Partial Public Class frmPointnameSetting
         ' ExecuteNonQuery returns the number of rows affected by an UPDATE or INSERT. An UPDATE
         ' against an empty table returns 0, and that value takes the success branch below.
         Dim rows As Integer
-        rows = command.ExecuteNonQuery()
+        ' The connection is closed whether the command succeeds or throws.
+        Try
+            rows = command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         ' -1 is what SqlClient returns when no row count is reported, for example when the server
         ' has SET NOCOUNT ON. A failure during execution surfaces as an exception, not as this
         ' value.
         If rows = -1 Then
             ' The message reads "An error occurred".
             MessageBox.Show("เกิดข้อผิดพลาด")
-            connection.Close()
         Else
             ' The message reads "Saved successfully". The same Pointname values reach the main
             ' screen whichever branch runs, since the array was filled earlier.

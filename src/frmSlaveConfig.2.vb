@@ -1741,9 +1741,8 @@ Partial Public Class frmSlaveConfig
         End If
 
 
-        ' The command uses the existing connection as it is, and nothing here opens it.
-        ' ExecuteNonQuery throws InvalidOperationException if the connection is not open at that
-        ' point.
+        ' Load and every save close the connection, so it is opened again here.
+        If connection.State = ConnectionState.Closed Then connection.Open()
         command = New SqlClient.SqlCommand(sql, connection)
         command.Parameters.Clear()
         ' All twenty checkbox states and all twenty point counts are saved, including those for
@@ -1804,14 +1803,15 @@ Partial Public Class frmSlaveConfig
         ' For an INSERT or UPDATE, ExecuteNonQuery returns the number of rows affected. A
         ' SqlException from the server propagates out of the handler, skipping both message boxes
         ' and the window resize.
-        n = command.ExecuteNonQuery()
+        Try
+            n = command.ExecuteNonQuery()
+        Finally
+            connection.Close()
+        End Try
         ' Only -1 is handled as a failure. A count of 0, as from the UPDATE on an empty table,
         ' goes to the success branch.
         If (n = -1) Then
             MessageBox.Show("เกิดข้อผิดพลาด")
-            ' This is the only place in the handler that closes the connection. Any later save
-            ' needs it opened again first.
-            connection.Close()
         Else
             ' The window is resized only after a successful save, and its height always follows
             ' Row. A group box narrower than 340 pixels, meaning Pitch * Column below 320, gets a

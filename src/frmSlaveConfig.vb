@@ -248,6 +248,7 @@ Partial Public Class frmSlaveConfig
         ' If any conversion or Value assignment in the loop throws, this line is not reached and
         ' the reader stays open.
         reader.Close()
+        connection.Close()
     End Sub
 
     ''' <summary>

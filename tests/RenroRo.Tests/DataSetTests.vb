@@ -25,6 +25,9 @@ Public Class DataSetTests
         data.TablePointName.AddTablePointNameRow(names)
         data.TablePointSetting.AddTablePointSettingRow(True, False, False, False, False, False, False, False, False, True,
                                                        16, 0, 0, 0, 0, 0, 0, 0, 0, 4, 10, 8)
+        Dim ids As Object = data.TablePointID.NewTablePointIDRow()
+        ids("P4_ID") = CShort(4)
+        data.TablePointID.Rows.Add(ids)
 
         Dim xml As New IO.StringWriter
         data.WriteXml(xml, XmlWriteMode.WriteSchema)
@@ -36,6 +39,7 @@ Public Class DataSetTests
         Assert.Equal("Stack", copy.TablePointName(0).P20_Name)
         Assert.Equal(True, copy.TablePointSetting(0)("Addr10_E_D"))
         Assert.Equal(8, copy.TablePointSetting(0)("PointColumms"))
+        Assert.Equal(CShort(4), copy.TablePointID.Rows(0)("P4_ID"))
     End Sub
 
     <Theory, InlineData(GetType(Database1DataSet1)), InlineData(GetType(Database1DataSet2))>

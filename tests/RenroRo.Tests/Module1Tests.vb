@@ -21,7 +21,7 @@ Public Class Module1Tests
         table.Rows.Add(New DateTime(2024, 3, 5), New TimeSpan(1, 2, 3), 42)
         table.Rows.Add(New DateTime(2024, 12, 31), New TimeSpan(23, 0, 9), 7)
         Assert.Equal({"Excel merge A1:Z1", "Excel A1 = Readings", "Excel merge A2:Z2",
-                      "Excel A3 = Date", "Excel B3 = Time", "Excel C3 = Value", "Excel bold A2:Z2 = True",
+                      "Excel A3 = Date", "Excel B3 = Time", "Excel C3 = Value", "Excel bold A3:Z3 = True",
                       "Excel A4 = '" & New DateTime(2024, 3, 5).ToShortDateString(), "Excel B4 = 01:02:03", "Excel C4 = 42",
                       "Excel A5 = '" & New DateTime(2024, 12, 31).ToShortDateString(), "Excel B5 = 23:00:09", "Excel C5 = 7"},
                      Export(table))

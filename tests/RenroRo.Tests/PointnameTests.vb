@@ -13,6 +13,7 @@ Public Class PointnameTests
                 names.TextBox1.Text = "Boiler"
                 names.TextBox100.Text = "Stack"
                 Assert.Equal("บันทึกสำเร็จ", ClickAndCloseMessage(names.Btn_Save))
+                Assert.Equal(ConnectionState.Closed, connection.State)
                 Assert.Equal("Boiler", main.Pointname(1))
                 Assert.Equal("Point2", main.Pointname(2))
                 Assert.Equal("Stack", main.Pointname(100))

@@ -23,7 +23,6 @@ Friend Module Program
             Sub()
                 Try
                     AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-                    Module1.point_c = 0
                     Dim forms As RenroRo.My.MyProject.MyForms = RenroRo.My.MyProject.Forms
                     forms.frmMain.Show()
                     body(forms)

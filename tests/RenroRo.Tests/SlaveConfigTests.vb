@@ -38,6 +38,7 @@ Public Class SlaveConfigTests
                 config.NumericUpDownROW.Value = 3
                 config.NumericUpDownColum.Value = 4
                 Assert.Equal(Saved, ClickAndCloseMessage(config.Button1))
+                Assert.Equal(ConnectionState.Closed, connection.State)
                 AssertLayout(main, 9, 3, 4)
                 Assert.Equal(2, main.No_Of_Slave)
                 Assert.Equal(New Byte() {1, 3}, main.Scan_Addr.Take(2))

@@ -25,6 +25,9 @@ Public Class StartTests
                 Assert.Equal(7, main.sumpointmaim)
                 Assert.Equal("Boiler", main.Pointname(1))
                 Assert.Equal("Point2", main.Pointname(2))
+                InitialValue()
+                AssertLayout(main, 7, 2, 3)
+                Assert.Equal(7, main.sumpointmaim)
             End Sub)
     End Sub
 
