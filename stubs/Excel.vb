@@ -1,6 +1,6 @@
 ' Stand-in for Excel, which cannot be had here: the members that Module1.SendToExcel calls. The
-' Application class is found by CreateObject("Excel.Application") through its ProgId. A sheet keeps
-' the cells written to it and prints each write to standard output, so that an export can be seen.
+' Application class is found by CreateObject("Excel.Application") through its ProgId. A sheet prints
+' each write to standard output, so that an export can be seen.
 Imports System.Runtime.InteropServices
 
 Namespace Global.Microsoft.Office.Interop.Excel
@@ -22,8 +22,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
     End Class
 
     Public Class Worksheet
-        Friend ReadOnly Values As New Dictionary(Of String, Object)
-        Friend ReadOnly Bold As New Dictionary(Of String, Boolean)
         Friend ReadOnly Merged As New List(Of String)
 
         Public Function Range(ByVal first As String, ByVal last As String) As Range
@@ -47,7 +45,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Function
 
         Friend Sub Write(ByVal row As Integer, ByVal column As Integer, ByVal value As Object)
-            Values(Address(row, column)) = value
             Console.WriteLine("Excel {0} = {1}", Address(row, column), value)
         End Sub
     End Class
@@ -100,12 +97,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public ReadOnly Property Font As New Font(Me)
 
         ''' <summary>The cell at a row and column counted from this range's top-left cell.</summary>
-        Default Public Property Item(ByVal row As Object, ByVal column As Object) As Object
-            Get
-                Dim value As Object = Nothing
-                Sheet.Values.TryGetValue(Worksheet.Address(Row1 + row - 1, Column1 + column - 1), value)
-                Return value
-            End Get
+        Default Public WriteOnly Property Item(ByVal row As Object, ByVal column As Object) As Object
             Set(ByVal value As Object)
                 Sheet.Write(Row1 + row - 1, Column1 + column - 1, value)
             End Set
@@ -121,7 +113,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
         Public WriteOnly Property Bold As Boolean
             Set(ByVal value As Boolean)
-                Owner.Sheet.Bold(Owner.Name) = value
                 Console.WriteLine("Excel bold {0} = {1}", Owner.Name, value)
             End Set
         End Property
