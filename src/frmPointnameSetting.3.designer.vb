@@ -1,4 +1,0 @@
-Partial Class frmPointnameSetting
-    Inherits System.Windows.Forms.Form
-
-End Class
