@@ -54,9 +54,7 @@ Partial Module Module1
         app.Visible = True
         workSheet.Range("A1", "Z1").Merge()
         workSheet.Range("A1", "Z1").Value = title
-        Dim sql As DataTable
         workSheet.Range("A2", "Z2").Merge()
-        sql = dataTb
         For i As Integer = 0 To headerText.Length - 1
             ' Headers fill row 3 from column A, and data starts at row 4.
             workSheet.Cells(3, i + 1) = headerText(i)
@@ -64,24 +62,23 @@ Partial Module Module1
         workSheet.Range("A3", "Z3").Font.Bold = True
         Dim tm As New TimeSpan
         Dim dat As New DateTime
-        For rows = 0 To sql.Rows.Count - 1
-            For columns = 0 To sql.Columns.Count - 1
+        For rows = 0 To dataTb.Rows.Count - 1
+            For columns = 0 To dataTb.Columns.Count - 1
                 If columns = 0 Then
                     ' Column 0 must convert to a date; a null value makes CDate throw.
-                    dat = CDate(sql.Rows(rows)(columns))
+                    dat = CDate(dataTb.Rows(rows)(columns))
                     ' The leading apostrophe makes Excel keep the date as text and hides the
                     ' apostrophe.
                     values = "'"
                     values = values & dat.ToShortDateString
                     workSheet.Cells(rows + 4, columns + 1) = values
                 ElseIf columns = 1 Then
-                    Dim data As Object = sql.Rows(rows)(columns)
                     ' Column 1 must hold a TimeSpan; 1 h 2 min 3 s is written as "01:02:03".
-                    tm = CType(data, TimeSpan)
+                    tm = CType(dataTb.Rows(rows)(columns), TimeSpan)
                     values = tm.ToString
                     workSheet.Cells(rows + 4, columns + 1) = values
                 Else
-                    workSheet.Cells(rows + 4, columns + 1) = sql.Rows(rows)(columns)
+                    workSheet.Cells(rows + 4, columns + 1) = dataTb.Rows(rows)(columns)
                 End If
             Next
         Next
