@@ -21,8 +21,6 @@ Partial Module Module1
         ' into and point_Row is its row. Both start at the top-left cell on every call.
         Dim point_Row As Integer = 0
         Dim point_Column As Integer = 0
-        Dim point_countRow As Integer = 0
-        Dim point_countColumn As Integer = 0
         ' Each call builds a new SqlConnection from conStr and stores it in the shared connection
         ' variable.
         connection = New SqlClient.SqlConnection(conStr)
@@ -2400,9 +2398,9 @@ Partial Module Module1
         End If
         '50
         If frmPointnameSetting.TextBox50.Text = "" Then
-            frmMain.Pointname(Pitch) = "Point50"
+            frmMain.Pointname(50) = "Point50"
         Else
-            frmMain.Pointname(Pitch) = frmPointnameSetting.TextBox50.Text
+            frmMain.Pointname(50) = frmPointnameSetting.TextBox50.Text
         End If
         '51
         If frmPointnameSetting.TextBox51.Text = "" Then
