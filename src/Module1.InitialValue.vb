@@ -437,10 +437,10 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel1.Visible = True
             frmMain.Panel1.Enabled = True
-            ' Cell origin: x = 20 + Pitch * column and y = 20 + Pitch * row. Neighbouring cells
-            ' are Pitch pixels apart, and the grid starts 20 pixels in from the parent's top-left
-            ' corner.
-            frmMain.Panel1.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            ' Cell origin: x = StartX1 + Pitch * column and y = StartY1 + Pitch * row. Neighbouring
+            ' cells are Pitch pixels apart, and the grid starts 20 pixels in from the parent's
+            ' top-left corner.
+            frmMain.Panel1.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             ' The panel wraps when the column reaches Column. With Column = 0 this test is true
             ' after every panel, so the panels stack in one column with one panel per row.
@@ -463,7 +463,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel2.Visible = True
             frmMain.Panel2.Enabled = True
-            frmMain.Panel2.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel2.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -479,7 +479,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel3.Visible = True
             frmMain.Panel3.Enabled = True
-            frmMain.Panel3.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel3.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -494,7 +494,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel4.Visible = True
             frmMain.Panel4.Enabled = True
-            frmMain.Panel4.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel4.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -511,7 +511,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel5.Visible = True
             frmMain.Panel5.Enabled = True
-            frmMain.Panel5.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel5.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -526,7 +526,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel6.Visible = True
             frmMain.Panel6.Enabled = True
-            frmMain.Panel6.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel6.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -541,7 +541,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel7.Visible = True
             frmMain.Panel7.Enabled = True
-            frmMain.Panel7.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel7.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -556,7 +556,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel8.Visible = True
             frmMain.Panel8.Enabled = True
-            frmMain.Panel8.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel8.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -571,7 +571,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel9.Visible = True
             frmMain.Panel9.Enabled = True
-            frmMain.Panel9.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel9.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -588,7 +588,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel10.Visible = True
             frmMain.Panel10.Enabled = True
-            frmMain.Panel10.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel10.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -604,7 +604,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel11.Visible = True
             frmMain.Panel11.Enabled = True
-            frmMain.Panel11.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel11.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -619,7 +619,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel12.Visible = True
             frmMain.Panel12.Enabled = True
-            frmMain.Panel12.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel12.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -634,7 +634,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel13.Visible = True
             frmMain.Panel13.Enabled = True
-            frmMain.Panel13.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel13.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -649,7 +649,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel14.Visible = True
             frmMain.Panel14.Enabled = True
-            frmMain.Panel14.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel14.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -664,7 +664,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel15.Visible = True
             frmMain.Panel15.Enabled = True
-            frmMain.Panel15.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel15.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -681,7 +681,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel16.Visible = True
             frmMain.Panel16.Enabled = True
-            frmMain.Panel16.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel16.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -696,7 +696,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel17.Visible = True
             frmMain.Panel17.Enabled = True
-            frmMain.Panel17.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel17.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -711,7 +711,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel18.Visible = True
             frmMain.Panel18.Enabled = True
-            frmMain.Panel18.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel18.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -726,7 +726,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel19.Visible = True
             frmMain.Panel19.Enabled = True
-            frmMain.Panel19.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel19.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -742,7 +742,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel20.Visible = True
             frmMain.Panel20.Enabled = True
-            frmMain.Panel20.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel20.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -757,7 +757,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel21.Visible = True
             frmMain.Panel21.Enabled = True
-            frmMain.Panel21.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel21.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -772,7 +772,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel22.Visible = True
             frmMain.Panel22.Enabled = True
-            frmMain.Panel22.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel22.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -787,7 +787,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel23.Visible = True
             frmMain.Panel23.Enabled = True
-            frmMain.Panel23.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel23.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -802,7 +802,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel24.Visible = True
             frmMain.Panel24.Enabled = True
-            frmMain.Panel24.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel24.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -818,7 +818,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel25.Visible = True
             frmMain.Panel25.Enabled = True
-            frmMain.Panel25.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel25.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -833,7 +833,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel26.Visible = True
             frmMain.Panel26.Enabled = True
-            frmMain.Panel26.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel26.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -848,7 +848,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel27.Visible = True
             frmMain.Panel27.Enabled = True
-            frmMain.Panel27.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel27.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -863,7 +863,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel28.Visible = True
             frmMain.Panel28.Enabled = True
-            frmMain.Panel28.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel28.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -878,7 +878,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel29.Visible = True
             frmMain.Panel29.Enabled = True
-            frmMain.Panel29.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel29.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -893,7 +893,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel30.Visible = True
             frmMain.Panel30.Enabled = True
-            frmMain.Panel30.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel30.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -908,7 +908,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel31.Visible = True
             frmMain.Panel31.Enabled = True
-            frmMain.Panel31.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel31.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -924,7 +924,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel32.Visible = True
             frmMain.Panel32.Enabled = True
-            frmMain.Panel32.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel32.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -939,7 +939,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel33.Visible = True
             frmMain.Panel33.Enabled = True
-            frmMain.Panel33.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel33.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -954,7 +954,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel34.Visible = True
             frmMain.Panel34.Enabled = True
-            frmMain.Panel34.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel34.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -969,7 +969,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel35.Visible = True
             frmMain.Panel35.Enabled = True
-            frmMain.Panel35.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel35.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -984,7 +984,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel36.Visible = True
             frmMain.Panel36.Enabled = True
-            frmMain.Panel36.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel36.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -999,7 +999,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel37.Visible = True
             frmMain.Panel37.Enabled = True
-            frmMain.Panel37.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel37.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1014,7 +1014,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel38.Visible = True
             frmMain.Panel38.Enabled = True
-            frmMain.Panel38.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel38.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1029,7 +1029,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel39.Visible = True
             frmMain.Panel39.Enabled = True
-            frmMain.Panel39.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel39.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1045,7 +1045,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel40.Visible = True
             frmMain.Panel40.Enabled = True
-            frmMain.Panel40.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel40.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1060,7 +1060,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel41.Visible = True
             frmMain.Panel41.Enabled = True
-            frmMain.Panel41.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel41.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1075,7 +1075,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel42.Visible = True
             frmMain.Panel42.Enabled = True
-            frmMain.Panel42.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel42.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1090,7 +1090,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel43.Visible = True
             frmMain.Panel43.Enabled = True
-            frmMain.Panel43.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel43.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1105,7 +1105,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel44.Visible = True
             frmMain.Panel44.Enabled = True
-            frmMain.Panel44.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel44.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1120,7 +1120,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel45.Visible = True
             frmMain.Panel45.Enabled = True
-            frmMain.Panel45.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel45.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1135,7 +1135,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel46.Visible = True
             frmMain.Panel46.Enabled = True
-            frmMain.Panel46.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel46.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1150,7 +1150,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel47.Visible = True
             frmMain.Panel47.Enabled = True
-            frmMain.Panel47.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel47.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1165,7 +1165,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel48.Visible = True
             frmMain.Panel48.Enabled = True
-            frmMain.Panel48.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel48.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1181,7 +1181,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel49.Visible = True
             frmMain.Panel49.Enabled = True
-            frmMain.Panel49.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel49.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1198,7 +1198,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel50.Visible = True
             frmMain.Panel50.Enabled = True
-            frmMain.Panel50.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel50.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1213,7 +1213,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel51.Visible = True
             frmMain.Panel51.Enabled = True
-            frmMain.Panel51.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel51.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1228,7 +1228,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel52.Visible = True
             frmMain.Panel52.Enabled = True
-            frmMain.Panel52.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel52.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1243,7 +1243,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel53.Visible = True
             frmMain.Panel53.Enabled = True
-            frmMain.Panel53.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel53.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1258,7 +1258,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel54.Visible = True
             frmMain.Panel54.Enabled = True
-            frmMain.Panel54.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel54.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1273,7 +1273,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel55.Visible = True
             frmMain.Panel55.Enabled = True
-            frmMain.Panel55.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel55.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1288,7 +1288,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel56.Visible = True
             frmMain.Panel56.Enabled = True
-            frmMain.Panel56.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel56.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1303,7 +1303,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel57.Visible = True
             frmMain.Panel57.Enabled = True
-            frmMain.Panel57.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel57.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1318,7 +1318,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel58.Visible = True
             frmMain.Panel58.Enabled = True
-            frmMain.Panel58.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel58.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1333,7 +1333,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel59.Visible = True
             frmMain.Panel59.Enabled = True
-            frmMain.Panel59.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel59.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1348,7 +1348,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel60.Visible = True
             frmMain.Panel60.Enabled = True
-            frmMain.Panel60.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel60.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1363,7 +1363,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel61.Visible = True
             frmMain.Panel61.Enabled = True
-            frmMain.Panel61.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel61.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1378,7 +1378,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel62.Visible = True
             frmMain.Panel62.Enabled = True
-            frmMain.Panel62.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel62.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1393,7 +1393,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel63.Visible = True
             frmMain.Panel63.Enabled = True
-            frmMain.Panel63.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel63.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1409,7 +1409,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel64.Visible = True
             frmMain.Panel64.Enabled = True
-            frmMain.Panel64.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel64.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1424,7 +1424,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel65.Visible = True
             frmMain.Panel65.Enabled = True
-            frmMain.Panel65.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel65.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1439,7 +1439,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel66.Visible = True
             frmMain.Panel66.Enabled = True
-            frmMain.Panel66.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel66.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1454,7 +1454,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel67.Visible = True
             frmMain.Panel67.Enabled = True
-            frmMain.Panel67.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel67.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1469,7 +1469,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel68.Visible = True
             frmMain.Panel68.Enabled = True
-            frmMain.Panel68.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel68.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1484,7 +1484,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel69.Visible = True
             frmMain.Panel69.Enabled = True
-            frmMain.Panel69.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel69.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1499,7 +1499,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel70.Visible = True
             frmMain.Panel70.Enabled = True
-            frmMain.Panel70.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel70.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1514,7 +1514,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel71.Visible = True
             frmMain.Panel71.Enabled = True
-            frmMain.Panel71.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel71.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1529,7 +1529,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel72.Visible = True
             frmMain.Panel72.Enabled = True
-            frmMain.Panel72.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel72.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1544,7 +1544,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel73.Visible = True
             frmMain.Panel73.Enabled = True
-            frmMain.Panel73.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel73.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1559,7 +1559,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel74.Visible = True
             frmMain.Panel74.Enabled = True
-            frmMain.Panel74.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel74.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1574,7 +1574,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel75.Visible = True
             frmMain.Panel75.Enabled = True
-            frmMain.Panel75.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel75.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1589,7 +1589,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel76.Visible = True
             frmMain.Panel76.Enabled = True
-            frmMain.Panel76.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel76.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1604,7 +1604,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel77.Visible = True
             frmMain.Panel77.Enabled = True
-            frmMain.Panel77.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel77.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1619,7 +1619,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel78.Visible = True
             frmMain.Panel78.Enabled = True
-            frmMain.Panel78.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel78.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1634,7 +1634,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel79.Visible = True
             frmMain.Panel79.Enabled = True
-            frmMain.Panel79.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel79.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1649,7 +1649,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel80.Visible = True
             frmMain.Panel80.Enabled = True
-            frmMain.Panel80.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel80.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1666,7 +1666,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.PanelP81.Visible = True
             frmMain.PanelP81.Enabled = True
-            frmMain.PanelP81.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.PanelP81.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1681,7 +1681,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel82.Visible = True
             frmMain.Panel82.Enabled = True
-            frmMain.Panel82.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel82.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1696,7 +1696,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel83.Visible = True
             frmMain.Panel83.Enabled = True
-            frmMain.Panel83.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel83.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1711,7 +1711,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel84.Visible = True
             frmMain.Panel84.Enabled = True
-            frmMain.Panel84.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel84.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1726,7 +1726,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel85.Visible = True
             frmMain.Panel85.Enabled = True
-            frmMain.Panel85.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel85.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1741,7 +1741,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel86.Visible = True
             frmMain.Panel86.Enabled = True
-            frmMain.Panel86.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel86.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1756,7 +1756,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel87.Visible = True
             frmMain.Panel87.Enabled = True
-            frmMain.Panel87.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel87.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1771,7 +1771,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel88.Visible = True
             frmMain.Panel88.Enabled = True
-            frmMain.Panel88.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel88.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1786,7 +1786,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel89.Visible = True
             frmMain.Panel89.Enabled = True
-            frmMain.Panel89.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel89.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1801,7 +1801,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel90.Visible = True
             frmMain.Panel90.Enabled = True
-            frmMain.Panel90.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel90.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1816,7 +1816,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel91.Visible = True
             frmMain.Panel91.Enabled = True
-            frmMain.Panel91.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel91.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1831,7 +1831,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel92.Visible = True
             frmMain.Panel92.Enabled = True
-            frmMain.Panel92.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel92.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1846,7 +1846,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel93.Visible = True
             frmMain.Panel93.Enabled = True
-            frmMain.Panel93.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel93.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1861,7 +1861,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel94.Visible = True
             frmMain.Panel94.Enabled = True
-            frmMain.Panel94.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel94.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1876,7 +1876,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel95.Visible = True
             frmMain.Panel95.Enabled = True
-            frmMain.Panel95.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel95.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1891,7 +1891,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel96.Visible = True
             frmMain.Panel96.Enabled = True
-            frmMain.Panel96.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel96.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1906,7 +1906,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel97.Visible = True
             frmMain.Panel97.Enabled = True
-            frmMain.Panel97.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel97.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1921,7 +1921,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel98.Visible = True
             frmMain.Panel98.Enabled = True
-            frmMain.Panel98.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel98.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1937,7 +1937,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel99.Visible = True
             frmMain.Panel99.Enabled = True
-            frmMain.Panel99.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel99.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1954,7 +1954,7 @@ Partial Module Module1
         If point_c < frmSlaveConfig.SumPoint Then
             frmMain.Panel100.Visible = True
             frmMain.Panel100.Enabled = True
-            frmMain.Panel100.Location = New Point(20 + Pitch * point_Column, 20 + Pitch * point_Row)
+            frmMain.Panel100.Location = New Point(StartX1 + Pitch * point_Column, StartY1 + Pitch * point_Row)
             point_Column += 1
             If point_Column >= Column Then
                 point_Column = 0
@@ -1968,7 +1968,7 @@ Partial Module Module1
         ' The group box is sized from the configured Row and Column, not from the panels actually
         ' placed. Example: Column = 5 and Row = 4 give a width of 20 + 5 × Pitch and a height of
         ' 20 + 4 × Pitch.
-        frmMain.GroupBox1.Size = New Size(20 + Pitch * Column, 20 + Pitch * Row)
+        frmMain.GroupBox1.Size = New Size(StartX1 + Pitch * Column, StartY1 + Pitch * Row)
         ' TextBox1 and ClrText_btn move down by Pitch for each configured row. The button always
         ' sits 130 pixels below the text box, since 270 - 140 = 130.
         frmMain.TextBox1.Location = New Point(40, 140 + Pitch * Row)

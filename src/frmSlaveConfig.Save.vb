@@ -184,9 +184,9 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel1.Visible = True
             frmMain.Panel1.Enabled = True
-            ' The position is a 20-pixel margin plus Pitch times the cell index. For example, cell
-            ' IX = 2, IY = 1 is placed at (20 + 2 * Pitch, 20 + Pitch).
-            frmMain.Panel1.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            ' The position is the StartX1, StartY1 margin of 20 pixels plus Pitch times the cell
+            ' index. For example, cell IX = 2, IY = 1 is placed at (20 + 2 * Pitch, 20 + Pitch).
+            frmMain.Panel1.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             ' This wraps to the next row after Column panels. For example, with Column = 4, panels
             ' 1 to 4 fill IY = 0 and panel 5 starts IY = 1 at IX = 0.
@@ -209,7 +209,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel2.Visible = True
             frmMain.Panel2.Enabled = True
-            frmMain.Panel2.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel2.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -224,7 +224,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel3.Visible = True
             frmMain.Panel3.Enabled = True
-            frmMain.Panel3.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel3.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -239,7 +239,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel4.Visible = True
             frmMain.Panel4.Enabled = True
-            frmMain.Panel4.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel4.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -254,7 +254,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel5.Visible = True
             frmMain.Panel5.Enabled = True
-            frmMain.Panel5.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel5.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -269,7 +269,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel6.Visible = True
             frmMain.Panel6.Enabled = True
-            frmMain.Panel6.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel6.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -284,7 +284,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel7.Visible = True
             frmMain.Panel7.Enabled = True
-            frmMain.Panel7.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel7.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -299,7 +299,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel8.Visible = True
             frmMain.Panel8.Enabled = True
-            frmMain.Panel8.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel8.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -314,7 +314,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel9.Visible = True
             frmMain.Panel9.Enabled = True
-            frmMain.Panel9.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel9.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -329,7 +329,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel10.Visible = True
             frmMain.Panel10.Enabled = True
-            frmMain.Panel10.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel10.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -344,7 +344,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel11.Visible = True
             frmMain.Panel11.Enabled = True
-            frmMain.Panel11.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel11.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -359,7 +359,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel12.Visible = True
             frmMain.Panel12.Enabled = True
-            frmMain.Panel12.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel12.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -374,7 +374,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel13.Visible = True
             frmMain.Panel13.Enabled = True
-            frmMain.Panel13.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel13.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -389,7 +389,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel14.Visible = True
             frmMain.Panel14.Enabled = True
-            frmMain.Panel14.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel14.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -404,7 +404,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel15.Visible = True
             frmMain.Panel15.Enabled = True
-            frmMain.Panel15.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel15.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -419,7 +419,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel16.Visible = True
             frmMain.Panel16.Enabled = True
-            frmMain.Panel16.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel16.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -434,7 +434,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel17.Visible = True
             frmMain.Panel17.Enabled = True
-            frmMain.Panel17.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel17.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -449,7 +449,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel18.Visible = True
             frmMain.Panel18.Enabled = True
-            frmMain.Panel18.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel18.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -464,7 +464,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel19.Visible = True
             frmMain.Panel19.Enabled = True
-            frmMain.Panel19.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel19.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -479,7 +479,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel20.Visible = True
             frmMain.Panel20.Enabled = True
-            frmMain.Panel20.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel20.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -494,7 +494,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel21.Visible = True
             frmMain.Panel21.Enabled = True
-            frmMain.Panel21.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel21.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -509,7 +509,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel22.Visible = True
             frmMain.Panel22.Enabled = True
-            frmMain.Panel22.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel22.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -524,7 +524,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel23.Visible = True
             frmMain.Panel23.Enabled = True
-            frmMain.Panel23.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel23.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -539,7 +539,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel24.Visible = True
             frmMain.Panel24.Enabled = True
-            frmMain.Panel24.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel24.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -554,7 +554,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel25.Visible = True
             frmMain.Panel25.Enabled = True
-            frmMain.Panel25.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel25.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -569,7 +569,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel26.Visible = True
             frmMain.Panel26.Enabled = True
-            frmMain.Panel26.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel26.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -584,7 +584,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel27.Visible = True
             frmMain.Panel27.Enabled = True
-            frmMain.Panel27.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel27.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -599,7 +599,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel28.Visible = True
             frmMain.Panel28.Enabled = True
-            frmMain.Panel28.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel28.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -614,7 +614,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel29.Visible = True
             frmMain.Panel29.Enabled = True
-            frmMain.Panel29.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel29.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -629,7 +629,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel30.Visible = True
             frmMain.Panel30.Enabled = True
-            frmMain.Panel30.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel30.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -644,7 +644,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel31.Visible = True
             frmMain.Panel31.Enabled = True
-            frmMain.Panel31.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel31.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -659,7 +659,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel32.Visible = True
             frmMain.Panel32.Enabled = True
-            frmMain.Panel32.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel32.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -674,7 +674,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel33.Visible = True
             frmMain.Panel33.Enabled = True
-            frmMain.Panel33.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel33.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -689,7 +689,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel34.Visible = True
             frmMain.Panel34.Enabled = True
-            frmMain.Panel34.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel34.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -704,7 +704,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel35.Visible = True
             frmMain.Panel35.Enabled = True
-            frmMain.Panel35.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel35.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -719,7 +719,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel36.Visible = True
             frmMain.Panel36.Enabled = True
-            frmMain.Panel36.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel36.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -734,7 +734,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel37.Visible = True
             frmMain.Panel37.Enabled = True
-            frmMain.Panel37.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel37.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -749,7 +749,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel38.Visible = True
             frmMain.Panel38.Enabled = True
-            frmMain.Panel38.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel38.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -764,7 +764,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel39.Visible = True
             frmMain.Panel39.Enabled = True
-            frmMain.Panel39.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel39.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -779,7 +779,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel40.Visible = True
             frmMain.Panel40.Enabled = True
-            frmMain.Panel40.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel40.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -794,7 +794,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel41.Visible = True
             frmMain.Panel41.Enabled = True
-            frmMain.Panel41.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel41.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -809,7 +809,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel42.Visible = True
             frmMain.Panel42.Enabled = True
-            frmMain.Panel42.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel42.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -824,7 +824,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel43.Visible = True
             frmMain.Panel43.Enabled = True
-            frmMain.Panel43.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel43.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -839,7 +839,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel44.Visible = True
             frmMain.Panel44.Enabled = True
-            frmMain.Panel44.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel44.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -854,7 +854,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel45.Visible = True
             frmMain.Panel45.Enabled = True
-            frmMain.Panel45.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel45.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -869,7 +869,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel46.Visible = True
             frmMain.Panel46.Enabled = True
-            frmMain.Panel46.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel46.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -884,7 +884,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel47.Visible = True
             frmMain.Panel47.Enabled = True
-            frmMain.Panel47.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel47.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -899,7 +899,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel48.Visible = True
             frmMain.Panel48.Enabled = True
-            frmMain.Panel48.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel48.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -914,7 +914,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel49.Visible = True
             frmMain.Panel49.Enabled = True
-            frmMain.Panel49.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel49.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -929,7 +929,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel50.Visible = True
             frmMain.Panel50.Enabled = True
-            frmMain.Panel50.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel50.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -944,7 +944,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel51.Visible = True
             frmMain.Panel51.Enabled = True
-            frmMain.Panel51.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel51.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -959,7 +959,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel52.Visible = True
             frmMain.Panel52.Enabled = True
-            frmMain.Panel52.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel52.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -974,7 +974,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel53.Visible = True
             frmMain.Panel53.Enabled = True
-            frmMain.Panel53.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel53.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -989,7 +989,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel54.Visible = True
             frmMain.Panel54.Enabled = True
-            frmMain.Panel54.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel54.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1004,7 +1004,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel55.Visible = True
             frmMain.Panel55.Enabled = True
-            frmMain.Panel55.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel55.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1019,7 +1019,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel56.Visible = True
             frmMain.Panel56.Enabled = True
-            frmMain.Panel56.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel56.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1034,7 +1034,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel57.Visible = True
             frmMain.Panel57.Enabled = True
-            frmMain.Panel57.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel57.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1049,7 +1049,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel58.Visible = True
             frmMain.Panel58.Enabled = True
-            frmMain.Panel58.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel58.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1064,7 +1064,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel59.Visible = True
             frmMain.Panel59.Enabled = True
-            frmMain.Panel59.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel59.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1079,7 +1079,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel60.Visible = True
             frmMain.Panel60.Enabled = True
-            frmMain.Panel60.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel60.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1094,7 +1094,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel61.Visible = True
             frmMain.Panel61.Enabled = True
-            frmMain.Panel61.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel61.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1109,7 +1109,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel62.Visible = True
             frmMain.Panel62.Enabled = True
-            frmMain.Panel62.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel62.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1124,7 +1124,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel63.Visible = True
             frmMain.Panel63.Enabled = True
-            frmMain.Panel63.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel63.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1139,7 +1139,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel64.Visible = True
             frmMain.Panel64.Enabled = True
-            frmMain.Panel64.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel64.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1154,7 +1154,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel65.Visible = True
             frmMain.Panel65.Enabled = True
-            frmMain.Panel65.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel65.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1169,7 +1169,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel66.Visible = True
             frmMain.Panel66.Enabled = True
-            frmMain.Panel66.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel66.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1184,7 +1184,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel67.Visible = True
             frmMain.Panel67.Enabled = True
-            frmMain.Panel67.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel67.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1199,7 +1199,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel68.Visible = True
             frmMain.Panel68.Enabled = True
-            frmMain.Panel68.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel68.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1214,7 +1214,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel69.Visible = True
             frmMain.Panel69.Enabled = True
-            frmMain.Panel69.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel69.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1229,7 +1229,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel70.Visible = True
             frmMain.Panel70.Enabled = True
-            frmMain.Panel70.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel70.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1244,7 +1244,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel71.Visible = True
             frmMain.Panel71.Enabled = True
-            frmMain.Panel71.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel71.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1258,7 +1258,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel72.Visible = True
             frmMain.Panel72.Enabled = True
-            frmMain.Panel72.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel72.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1273,7 +1273,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel73.Visible = True
             frmMain.Panel73.Enabled = True
-            frmMain.Panel73.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel73.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1288,7 +1288,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel74.Visible = True
             frmMain.Panel74.Enabled = True
-            frmMain.Panel74.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel74.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1303,7 +1303,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel75.Visible = True
             frmMain.Panel75.Enabled = True
-            frmMain.Panel75.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel75.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1318,7 +1318,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel76.Visible = True
             frmMain.Panel76.Enabled = True
-            frmMain.Panel76.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel76.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1333,7 +1333,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel77.Visible = True
             frmMain.Panel77.Enabled = True
-            frmMain.Panel77.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel77.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1348,7 +1348,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel78.Visible = True
             frmMain.Panel78.Enabled = True
-            frmMain.Panel78.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel78.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1363,7 +1363,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel79.Visible = True
             frmMain.Panel79.Enabled = True
-            frmMain.Panel79.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel79.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1378,7 +1378,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel80.Visible = True
             frmMain.Panel80.Enabled = True
-            frmMain.Panel80.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel80.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1395,7 +1395,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.PanelP81.Visible = True
             frmMain.PanelP81.Enabled = True
-            frmMain.PanelP81.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.PanelP81.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1410,7 +1410,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel82.Visible = True
             frmMain.Panel82.Enabled = True
-            frmMain.Panel82.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel82.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1425,7 +1425,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel83.Visible = True
             frmMain.Panel83.Enabled = True
-            frmMain.Panel83.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel83.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1440,7 +1440,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel84.Visible = True
             frmMain.Panel84.Enabled = True
-            frmMain.Panel84.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel84.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1455,7 +1455,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel85.Visible = True
             frmMain.Panel85.Enabled = True
-            frmMain.Panel85.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel85.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1470,7 +1470,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel86.Visible = True
             frmMain.Panel86.Enabled = True
-            frmMain.Panel86.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel86.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1485,7 +1485,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel87.Visible = True
             frmMain.Panel87.Enabled = True
-            frmMain.Panel87.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel87.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1500,7 +1500,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel88.Visible = True
             frmMain.Panel88.Enabled = True
-            frmMain.Panel88.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel88.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1515,7 +1515,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel89.Visible = True
             frmMain.Panel89.Enabled = True
-            frmMain.Panel89.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel89.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1530,7 +1530,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel90.Visible = True
             frmMain.Panel90.Enabled = True
-            frmMain.Panel90.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel90.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1545,7 +1545,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel91.Visible = True
             frmMain.Panel91.Enabled = True
-            frmMain.Panel91.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel91.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1560,7 +1560,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel92.Visible = True
             frmMain.Panel92.Enabled = True
-            frmMain.Panel92.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel92.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1575,7 +1575,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel93.Visible = True
             frmMain.Panel93.Enabled = True
-            frmMain.Panel93.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel93.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1589,7 +1589,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel94.Visible = True
             frmMain.Panel94.Enabled = True
-            frmMain.Panel94.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel94.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1604,7 +1604,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel95.Visible = True
             frmMain.Panel95.Enabled = True
-            frmMain.Panel95.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel95.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1619,7 +1619,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel96.Visible = True
             frmMain.Panel96.Enabled = True
-            frmMain.Panel96.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel96.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1634,7 +1634,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel97.Visible = True
             frmMain.Panel97.Enabled = True
-            frmMain.Panel97.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel97.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1649,7 +1649,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel98.Visible = True
             frmMain.Panel98.Enabled = True
-            frmMain.Panel98.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel98.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1664,7 +1664,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel99.Visible = True
             frmMain.Panel99.Enabled = True
-            frmMain.Panel99.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel99.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1680,7 +1680,7 @@ Partial Public Class frmSlaveConfig
         If a < SumPoint Then
             frmMain.Panel100.Visible = True
             frmMain.Panel100.Enabled = True
-            frmMain.Panel100.Location = New Point(20 + Pitch * IX, 20 + Pitch * IY)
+            frmMain.Panel100.Location = New Point(StartX1 + Pitch * IX, StartY1 + Pitch * IY)
             IX += 1
             If IX >= Column Then
                 IX = 0
@@ -1695,7 +1695,7 @@ Partial Public Class frmSlaveConfig
         ' The group box is sized from Row and Column, not from SumPoint. It spans Row full rows of
         ' Pitch whether or not those rows are filled. For example, Row = 3 and Column = 4 give 20
         ' + 4 * Pitch by 20 + 3 * Pitch.
-        frmMain.GroupBox1.Size = New Size(20 + Pitch * Column, 20 + Pitch * Row)
+        frmMain.GroupBox1.Size = New Size(StartX1 + Pitch * Column, StartY1 + Pitch * Row)
         ' The text box follows the grid height. It is placed 140 pixels plus Row rows of Pitch
         ' down from the top, so it moves with Row but not with SumPoint.
         frmMain.TextBox1.Location = New Point(40, 140 + Pitch * Row)
